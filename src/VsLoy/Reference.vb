@@ -298,4 +298,156 @@ Namespace VsLoy
         End Property
     End Class
     
+    ''' <summary>
+    ''' Base of the SYDANIA_ records. Every setter of a subclass reports its change through
+    ''' RaisePropertyChanged here.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="XppObjectBase", [Namespace]:="http://schemas.datacontract.org/2004/07/Dynamics.Ax.Application"),  _
+     System.SerializableAttribute()>  _
+    Public Class XppObjectBase
+        Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
+        
+        <System.NonSerializedAttribute()>  _
+        Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
+        
+        <Global.System.ComponentModel.BrowsableAttribute(false)>  _
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
+            Get
+                Return Me.extensionDataField
+            End Get
+            Set
+                Me.extensionDataField = value
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="SYDANIA_LoyaltyMemberInfo", [Namespace]:="http://schemas.datacontract.org/2004/07/Dynamics.Ax.Application"),  _
+     System.SerializableAttribute()>  _
+    Public Class SYDANIA_LoyaltyMemberInfo
+        Inherits XppObjectBase
+        
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private CardNumberField As String
+        
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private NameOnCardField As String
+        
+        <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property CardNumber() As String
+            Get
+                Return Me.CardNumberField
+            End Get
+            Set
+                If (Object.ReferenceEquals(Me.CardNumberField, value) <> true) Then
+                    Me.CardNumberField = value
+                    Me.RaisePropertyChanged("CardNumber")
+                End If
+            End Set
+        End Property
+        
+        <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property NameOnCard() As String
+            Get
+                Return Me.NameOnCardField
+            End Get
+            Set
+                If (Object.ReferenceEquals(Me.NameOnCardField, value) <> true) Then
+                    Me.NameOnCardField = value
+                    Me.RaisePropertyChanged("NameOnCard")
+                End If
+            End Set
+        End Property
+    End Class
+    
+    ''' <summary>
+    ''' Sent as the SOAP header of every request: the company, language and user the service
+    ''' works as.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="CallContext", [Namespace]:="http://schemas.microsoft.com/dynamics/2010/01/datacontracts"),  _
+     System.SerializableAttribute()>  _
+    Public Class CallContext
+        Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
+        
+        <System.NonSerializedAttribute()>  _
+        Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
+        
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private CompanyField As String
+        
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private LanguageField As String
+        
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private LogonAsUserField As String
+        
+        <Global.System.ComponentModel.BrowsableAttribute(false)>  _
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
+            Get
+                Return Me.extensionDataField
+            End Get
+            Set
+                Me.extensionDataField = value
+            End Set
+        End Property
+        
+        <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property Company() As String
+            Get
+                Return Me.CompanyField
+            End Get
+            Set
+                If (Object.ReferenceEquals(Me.CompanyField, value) <> true) Then
+                    Me.CompanyField = value
+                    Me.RaisePropertyChanged("Company")
+                End If
+            End Set
+        End Property
+        
+        <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property Language() As String
+            Get
+                Return Me.LanguageField
+            End Get
+            Set
+                If (Object.ReferenceEquals(Me.LanguageField, value) <> true) Then
+                    Me.LanguageField = value
+                    Me.RaisePropertyChanged("Language")
+                End If
+            End Set
+        End Property
+        
+        <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property LogonAsUser() As String
+            Get
+                Return Me.LogonAsUserField
+            End Get
+            Set
+                If (Object.ReferenceEquals(Me.LogonAsUserField, value) <> true) Then
+                    Me.LogonAsUserField = value
+                    Me.RaisePropertyChanged("LogonAsUser")
+                End If
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+    
 End Namespace
