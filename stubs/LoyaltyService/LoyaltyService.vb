@@ -100,7 +100,7 @@ Public Class LoyaltyService
 
     Public Function vPOSPostRedeemPointsSvc(ByVal request As LoyaltyMemberServiceVPOSPostRedeemPointsSvcRequest) As LoyaltyMemberServiceVPOSPostRedeemPointsSvcResponse Implements LoyaltyMemberService.vPOSPostRedeemPointsSvc
         Dim xMember As Member = Find(request._cardNumber)
-        If xMember.Blocked Then Throw Fault("The card " & request._cardNumber & " is blocked.")
+        If xMember.Blocked Then Throw Fault("Card " & request._cardNumber & " is blocked.")
         If request._points > xMember.AvailablePoints() Then Throw Fault("Only " & xMember.AvailablePoints().ToString() & " points are available.")
         Return New LoyaltyMemberServiceVPOSPostRedeemPointsSvcResponse(Post(request._cardNumber, request._points, request._trnsNum, request._points.ToString() & " points redeemed"))
     End Function
