@@ -50,7 +50,6 @@ Public Class TrLoyalty
             xClient.ClientCredentials.Windows.ClientCredential = xCredential
             xCheck = OffDialogThread(Function() xClient.vPOSCheckPointsSvc(xContext, xMemberCardNo, xStoreId))
         Catch ex As Exception
-            xCheck = Nothing
             Refuse(ex.Message)
             Return
         End Try
