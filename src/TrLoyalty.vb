@@ -48,7 +48,7 @@ Public Class TrLoyalty
             ' The endpoint comes from the application configuration.
             xClient = New VsLoy.LoyaltyMemberServiceClient()
             xClient.ClientCredentials.Windows.ClientCredential = xCredential
-            xCheck = OffDialogThread(Function() xClient.vPOSCheckPointsSvc(xContext, xMemberCardNo, xStoreId))
+            xCheck = CallService(Function() xClient.vPOSCheckPointsSvc(xContext, xMemberCardNo, xStoreId))
         Catch ex As Exception
             Refuse(ex.Message)
             Return
@@ -74,11 +74,17 @@ Public Class TrLoyalty
 
     End Sub
 
-    ' Under Mono a blocking service call made on the dialog's thread can wait until it times out
-    ' for a reply that only this thread would hand on, so each call runs on the thread pool while
-    ' the dialog waits for it.
-    Private Shared Function OffDialogThread(Of T)(ByVal zCall As Func(Of T)) As T
-        Return Threading.Tasks.Task.Run(zCall).GetAwaiter().GetResult()
+    ' Under Mono a blocking service call can wait until it times out for a reply that is handed on
+    ' through the dialog's synchronization context, which the waiting thread never runs, so each
+    ' call is made without it.
+    Private Shared Function CallService(Of T)(ByVal zCall As Func(Of T)) As T
+        Dim xSyncContext = Threading.SynchronizationContext.Current
+        Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
+        Try
+            Return zCall()
+        Finally
+            Threading.SynchronizationContext.SetSynchronizationContext(xSyncContext)
+        End Try
     End Function
 
     ' Only closing is possible once the card cannot be used.
@@ -135,9 +141,9 @@ Public Class TrLoyalty
         Dim xReply As String
         Try
             If xActionType = Module1.ActionType.Redeem Then
-                xReply = OffDialogThread(Function() xClient.vPOSPostRedeemPointsSvc(xContext, xMemberCardNo, xStoreId, xCheck.affiliation, xPoints, xAmount, xInvoiceNo, Date.Now, xInvoiceAmount))
+                xReply = CallService(Function() xClient.vPOSPostRedeemPointsSvc(xContext, xMemberCardNo, xStoreId, xCheck.affiliation, xPoints, xAmount, xInvoiceNo, Date.Now, xInvoiceAmount))
             Else
-                xReply = OffDialogThread(Function() xClient.vPOSPostRefundPointsSvc(xContext, xMemberCardNo, xStoreId, xCheck.affiliation, xPoints, xAmount, xInvoiceNo, Date.Now, xInvoiceAmount))
+                xReply = CallService(Function() xClient.vPOSPostRefundPointsSvc(xContext, xMemberCardNo, xStoreId, xCheck.affiliation, xPoints, xAmount, xInvoiceNo, Date.Now, xInvoiceAmount))
             End If
         Catch ex As Exception
             lblMessage.Text = ex.Message
