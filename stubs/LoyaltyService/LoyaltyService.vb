@@ -68,7 +68,8 @@ Public Class LoyaltyService
     End Function
 
     Private Shared Function Fault(ByVal zReason As String) As FaultException
-        Return New FaultException(Of AifFault)(New AifFault With {.CustomDetailXml = zReason}, New FaultReason(zReason))
+        Dim xMessage As New InfologMessage With {.InfologMessageType = InfologMessageType.[Error], .Message = zReason}
+        Return New FaultException(Of AifFault)(New AifFault With {.InfologMessageList = {xMessage}}, New FaultReason(zReason))
     End Function
 
     Private Function Find(ByVal zCardNumber As String) As Member

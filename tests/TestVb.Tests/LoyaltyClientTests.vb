@@ -63,8 +63,9 @@ Public Class LoyaltyClientTests
 
     <Fact>
     Public Sub UnknownCardEndsInAFault()
-        Dim xFault = Assert.ThrowsAny(Of System.ServiceModel.FaultException)(Function() xClient.getMemberDetails(xContext, "8800009999"))
+        Dim xFault = Assert.Throws(Of System.ServiceModel.FaultException(Of AifFault))(Function() xClient.getMemberDetails(xContext, "8800009999"))
         Assert.Contains("8800009999", xFault.Message)
+        Assert.Equal(InfologMessageType.[Error], xFault.Detail.InfologMessageList.Single().InfologMessageType)
     End Sub
 
 End Class
