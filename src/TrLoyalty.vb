@@ -68,7 +68,7 @@ Public Class TrLoyalty
             Dim xAmount As Decimal
             If Decimal.TryParse(xRefundAmt, xAmount) Then
                 lblAmount.Text = xAmount.ToString()
-                txtPoints.Text = (xAmount * xCheck.ConversionPoints / xCheck.ConversionAmount).ToString()
+                txtPoints.Text = AmountToPoints(xAmount).ToString()
             End If
         End If
 
@@ -94,11 +94,20 @@ Public Class TrLoyalty
         btnOK.Enabled = False
     End Sub
 
+    ' The conversion of the check's reply, one way and the other.
+    Private Function PointsToAmount(ByVal zPoints As Decimal) As Decimal
+        Return zPoints * xCheck.ConversionAmount / xCheck.ConversionPoints
+    End Function
+
+    Private Function AmountToPoints(ByVal zAmount As Decimal) As Decimal
+        Return zAmount * xCheck.ConversionPoints / xCheck.ConversionAmount
+    End Function
+
     Private Sub txtPoints_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtPoints.TextChanged
         Dim xPoints As Decimal
         If xActionType = Module1.ActionType.Redeem AndAlso xCheck IsNot Nothing Then
             If Decimal.TryParse(txtPoints.Text, xPoints) Then
-                lblAmount.Text = (xPoints * xCheck.ConversionAmount / xCheck.ConversionPoints).ToString()
+                lblAmount.Text = PointsToAmount(xPoints).ToString()
             Else
                 lblAmount.Text = ""
             End If
@@ -125,7 +134,7 @@ Public Class TrLoyalty
                 lblMessage.Text = "Only " & xCheck.AvailablePoints.ToString() & " points are available."
                 Return
             End If
-            xAmount = xPoints * xCheck.ConversionAmount / xCheck.ConversionPoints
+            xAmount = PointsToAmount(xPoints)
             If xAmount > xInvoiceAmount Then
                 lblMessage.Text = "The amount " & xAmount.ToString() & " is above the invoice amount."
                 Return
@@ -135,7 +144,7 @@ Public Class TrLoyalty
                 lblMessage.Text = "The refund amount " & xRefundAmt & " is not a number other than 0."
                 Return
             End If
-            xPoints = xAmount * xCheck.ConversionPoints / xCheck.ConversionAmount
+            xPoints = AmountToPoints(xAmount)
         End If
 
         Dim xReply As String
