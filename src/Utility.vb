@@ -31,6 +31,7 @@
         Dim xForm As New TrLoyalty(zActionType, zContextLanguage, zContextCompany, zContextLogUser, zProxyDomain, zProxyUserName, zProxyPassword, zStoreId, zMemberCardNo, zInvoiceNo, zInvoiceAmt, zVposPath, zRefundAmt)
         ' ShowDialog blocks, so the COM caller waits here until staff close the dialog.
         xForm.ShowDialog()
+        xForm.Dispose()
 
     End Sub
 
