@@ -1,7 +1,7 @@
 Imports TestVb.VsLoy
 
-' The client's jobs, through LoyaltyMemberServiceClient's synchronous members, against the stand-in
-' service.
+' The client's operations, through LoyaltyMemberServiceClient's synchronous members, against the
+' stand-in service.
 <Collection("Stand-in")>
 Public Class LoyaltyClientTests
     Implements IDisposable

@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports TestVb.VsLoy
 
-' The jobs of the loyalty dialog, called through Utility as the point-of-sale program calls it,
+' What the loyalty dialog does, called through Utility as the point-of-sale program calls it,
 ' against the stand-in service.
 <Collection("Stand-in")>
 Public Class LoyaltyDialogTests
